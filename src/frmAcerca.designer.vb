@@ -81,7 +81,7 @@ Partial Class frmAcerca
         'imgLogoRENLEZA
         '
         Me.imgLogoRENLEZA.BackColor = System.Drawing.Color.Transparent
-        Me.imgLogoRENLEZA.BackgroundImage = My.Resources.logoRENLEZA
+        Me.imgLogoRENLEZA.BackgroundImage = Global.Minerva.Resources.logoRENLEZA
         Me.imgLogoRENLEZA.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.imgLogoRENLEZA.Location = New System.Drawing.Point(9, 216)
         Me.imgLogoRENLEZA.Name = "imgLogoRENLEZA"
@@ -126,7 +126,7 @@ Partial Class frmAcerca
         '
         'imgLogoMinerva
         '
-        Me.imgLogoMinerva.BackgroundImage = My.Resources.logoMinerva
+        Me.imgLogoMinerva.BackgroundImage = Global.Minerva.Resources.logoMinerva
         Me.imgLogoMinerva.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.imgLogoMinerva.Location = New System.Drawing.Point(99, 7)
         Me.imgLogoMinerva.Name = "imgLogoMinerva"

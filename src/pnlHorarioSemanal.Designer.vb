@@ -288,7 +288,7 @@ Partial Class pnlHorarioSemanal
         '
         'imgNo3
         '
-        Me.imgNo3.BackgroundImage = Global.Minerva.My.Resources.Resources.no
+        Me.imgNo3.BackgroundImage = Global.Minerva.Resources.no
         Me.imgNo3.Location = New System.Drawing.Point(537, 24)
         Me.imgNo3.Name = "imgNo3"
         Me.imgNo3.Size = New System.Drawing.Size(20, 20)
@@ -298,7 +298,7 @@ Partial Class pnlHorarioSemanal
         '
         'imgNo2
         '
-        Me.imgNo2.BackgroundImage = Global.Minerva.My.Resources.Resources.no
+        Me.imgNo2.BackgroundImage = Global.Minerva.Resources.no
         Me.imgNo2.Location = New System.Drawing.Point(410, 24)
         Me.imgNo2.Name = "imgNo2"
         Me.imgNo2.Size = New System.Drawing.Size(20, 20)
@@ -308,7 +308,7 @@ Partial Class pnlHorarioSemanal
         '
         'imgNo1
         '
-        Me.imgNo1.BackgroundImage = Global.Minerva.My.Resources.Resources.no
+        Me.imgNo1.BackgroundImage = Global.Minerva.Resources.no
         Me.imgNo1.Location = New System.Drawing.Point(280, 24)
         Me.imgNo1.Name = "imgNo1"
         Me.imgNo1.Size = New System.Drawing.Size(20, 20)
