@@ -1,0 +1,3 @@
+Public Class pnlTrabajoTemplate
+
+End Class
