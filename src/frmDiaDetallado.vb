@@ -10,6 +10,14 @@ Public Class frmDiaDetallado
 		' Llamada necesaria para el diseñador.
 		InitializeComponent()
 
+		' materia1 is the 13:00 column and materia7 the 19:00 one; a cell shows the subject when its hour
+		' falls within the class.
+		nombreMateria = Materia
+		Dim celdas = {materia1, materia2, materia3, materia4, materia5, materia6, materia7}
+		For i = 0 To 6
+			Dim hora = TimeSpan.FromHours(13 + i)
+			celdas(i).Text = If(hora >= TimeSpan.Parse(horaInicio) AndAlso hora < TimeSpan.Parse(horaFin), nombreMateria, "")
+		Next
 	End Sub
 
 	Dim colapsado As Boolean = False
