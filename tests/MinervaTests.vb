@@ -26,19 +26,28 @@ Public Class MinervaTests
     Public Sub ArrancaConElPanelLateralYElHorario()
         Dim aplicacion As New Global.Minerva.My.MyApplication()
         Dim principal As Minerva = Nothing
+        Dim predeterminada As Minerva = Nothing
+        Dim paneles As New List(Of Control)
         Dim reloj As New Timer With {.Interval = 300}
         AddHandler reloj.Tick, Sub()
                                    reloj.Stop()
-                                   principal = Application.OpenForms.OfType(Of Minerva)().Single()
-                                   Assert.That(principal, [Is].SameAs(Global.Minerva.My.MyProject.Forms.Minerva))
-                                   Assert.That(principal.pnlBorde.Controls.OfType(Of pnlLogin)().Single().Location, [Is].EqualTo(New Point(1000, 27)))
-                                   Assert.That(principal.pnlBorde.Controls.OfType(Of pnlHorarioSemanal)().Single().Location, [Is].EqualTo(New Point(3, 27)))
-                                   principal.Close()
+                                   predeterminada = Global.Minerva.My.MyProject.Forms.Minerva
+                                   For Each abierta In Application.OpenForms.OfType(Of Minerva)().ToList()
+                                       principal = abierta
+                                       paneles.AddRange(abierta.pnlBorde.Controls.OfType(Of UserControl)())
+                                       abierta.Close()
+                                   Next
                                End Sub
         ventana.Dispose()
         reloj.Start()
-        aplicacion.Run({})
-        Assert.That(principal, [Is].Not.Null)
+        Try
+            aplicacion.Run({})
+        Finally
+            reloj.Dispose()
+        End Try
+        Assert.That(principal, [Is].SameAs(predeterminada))
+        Assert.That(paneles.OfType(Of pnlLogin)().Single().Location, [Is].EqualTo(New Point(1000, 27)))
+        Assert.That(paneles.OfType(Of pnlHorarioSemanal)().Single().Location, [Is].EqualTo(New Point(3, 27)))
     End Sub
 
     <Test>
@@ -63,12 +72,14 @@ Public Class MinervaTests
         Dim reloj As New Timer With {.Interval = 300}
         AddHandler reloj.Tick, Sub()
                                    reloj.Stop()
-                                   Dim acerca = Application.OpenForms.OfType(Of frmAcerca)().Single()
-                                   version = acerca.lblVersion.Text
-                                   acerca.Close()
+                                   For Each acerca In Application.OpenForms.OfType(Of frmAcerca)().ToList()
+                                       version = acerca.lblVersion.Text
+                                       acerca.Close()
+                                   Next
                                End Sub
         reloj.Start()
         Clic(lateral.lblCreditos)
+        reloj.Dispose()
         Assert.That(version, [Is].EqualTo("Versión 0.1 alfa"))
     End Sub
 
