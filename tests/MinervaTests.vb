@@ -18,7 +18,7 @@ Public Class MinervaTests
     End Sub
 
     ''' <summary>Raises a control's Click as a mouse click on it does.</summary>
-    Friend Shared Sub Clic(control As Control)
+    Private Shared Sub Clic(control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
     End Sub
 
