@@ -14,9 +14,10 @@ Public Class frmDiaDetallado
 		' falls within the class.
 		nombreMateria = Materia
 		Dim celdas = {materia1, materia2, materia3, materia4, materia5, materia6, materia7}
+		Dim inicio = TimeSpan.Parse(horaInicio), fin = TimeSpan.Parse(horaFin)
 		For i = 0 To 6
 			Dim hora = TimeSpan.FromHours(13 + i)
-			celdas(i).Text = If(hora >= TimeSpan.Parse(horaInicio) AndAlso hora < TimeSpan.Parse(horaFin), nombreMateria, "")
+			celdas(i).Text = If(hora >= inicio AndAlso hora < fin, nombreMateria, "")
 		Next
 	End Sub
 
