@@ -15,6 +15,7 @@ Public Class pnlAccionTemplate
 
         ' Owned by the hosting form, so it stays modal over it.
         frmCreditos.ShowDialog(Me.ParentForm())
+        frmCreditos.Dispose()
     End Sub
 #End Region
 

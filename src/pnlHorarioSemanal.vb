@@ -19,6 +19,12 @@ Public Class pnlHorarioSemanal
         Me.Controls.Remove(x4)
         Me.Controls.Remove(x5)
         Me.Controls.Remove(x6)
+        x1?.Dispose()
+        x2?.Dispose()
+        x3?.Dispose()
+        x4?.Dispose()
+        x5?.Dispose()
+        x6?.Dispose()
         lblInfoMaterias1.Visible = False
         pnlDias.Visible = False
         pnlScrollDetallado.Controls.Clear()
@@ -53,6 +59,9 @@ Public Class pnlHorarioSemanal
     ''' comboDia. The entries ignore the chosen day and shift.
     ''' </summary>
     Private Sub crearTablaCompleta()
+        For i = pnlScrollDetallado.Controls.Count - 1 To 0 Step -1
+            pnlScrollDetallado.Controls(i).Dispose()
+        Next
         pnlScrollDetallado.Controls.Clear()
         lblInfoMaterias1.Visible = True
         pnlDias.Visible = True
@@ -128,6 +137,9 @@ Public Class pnlHorarioSemanal
         Me.Controls.Remove(x4)
         Me.Controls.Remove(x5)
         Me.Controls.Remove(x6)
+        For i = pnlScrollDetallado.Controls.Count - 1 To 0 Step -1
+            pnlScrollDetallado.Controls(i).Dispose()
+        Next
         pnlScrollDetallado.Controls.Clear()
         lblInfoMaterias1.Visible = False
         pnlDias.Visible = False
