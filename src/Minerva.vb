@@ -38,28 +38,28 @@ Public Class Minerva
     ''' would otherwise swallow the mouse events.
     ''' </summary>
     Private Sub btnCerrar_Enter(sender As Object, e As EventArgs) Handles btnCerrar.MouseEnter, lblCerrar.MouseEnter
-        btnCerrar.BackColor() = Color.Maroon
-        lblCerrar.BackColor() = Color.Maroon
+        btnCerrar.BackColor = Color.Maroon
+        lblCerrar.BackColor = Color.Maroon
     End Sub
 
     Private Sub btnCerrar_Leave(sender As Object, e As EventArgs) Handles btnCerrar.MouseLeave, lblCerrar.MouseLeave
         ' Restores the border panel's colour so the button blends back in.
-        btnCerrar.BackColor() = pnlBorde.BackColor()
-        lblCerrar.BackColor() = pnlBorde.BackColor()
+        btnCerrar.BackColor = pnlBorde.BackColor
+        lblCerrar.BackColor = pnlBorde.BackColor
     End Sub
 
     Private Sub btnMinimizar_Click(sender As Object, e As EventArgs) Handles btnMinimizar.Click, lblMinimizar.Click
-        Me.WindowState() = FormWindowState.Minimized
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 
     Private Sub btnMinimizar_Enter(sender As Object, e As EventArgs) Handles btnMinimizar.MouseEnter, lblMinimizar.MouseEnter
-        btnMinimizar.BackColor() = Color.DodgerBlue
-        lblMinimizar.BackColor() = Color.DodgerBlue
+        btnMinimizar.BackColor = Color.DodgerBlue
+        lblMinimizar.BackColor = Color.DodgerBlue
     End Sub
 
     Private Sub btnMinimizar_Leave(sender As Object, e As EventArgs) Handles btnMinimizar.MouseLeave, lblMinimizar.MouseLeave
-        btnMinimizar.BackColor() = pnlBorde.BackColor()
-        lblMinimizar.BackColor() = pnlBorde.BackColor()
+        btnMinimizar.BackColor = pnlBorde.BackColor
+        lblMinimizar.BackColor = pnlBorde.BackColor
     End Sub
 
 #End Region
@@ -67,9 +67,9 @@ Public Class Minerva
 #Region "Mover formulario sin la barra de título"
 
     Private Sub pnlBorde_MouseDown(sender As Object, e As MouseEventArgs) Handles pnlBorde.MouseDown, lblTitulo.MouseDown
-        If e.Button() = MouseButtons.Left Then
-            pnlBorde.Capture() = False
-            lblTitulo.Capture() = False
+        If e.Button = MouseButtons.Left Then
+            pnlBorde.Capture = False
+            lblTitulo.Capture = False
             ' Releasing capture lets the default window procedure take over the mouse, and this
             ' message makes Windows drag the borderless form as if by its title bar.
             Dim msg = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)

@@ -14,7 +14,7 @@ Public Class pnlAccionTemplate
         Dim frmCreditos As New frmAcerca()
 
         ' Owned by the hosting form, so it stays modal over it.
-        frmCreditos.ShowDialog(Me.ParentForm())
+        frmCreditos.ShowDialog(Me.ParentForm)
         frmCreditos.Dispose()
     End Sub
 #End Region
