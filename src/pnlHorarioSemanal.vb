@@ -1,6 +1,6 @@
 Public Class pnlHorarioSemanal
 
-    Private x1, x2, x3, x4, x5, x6 As frmDia
+    Private frmLunes, frmMartes, frmMiercoles, frmJueves, frmViernes, frmSabado As frmDia
 
 
     Private Sub pnlHorarioSemanal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -13,45 +13,45 @@ Public Class pnlHorarioSemanal
     ''' of stacking.
     ''' </summary>
     Private Sub crearHorariosDiarios()
-        Me.Controls.Remove(x1)
-        Me.Controls.Remove(x2)
-        Me.Controls.Remove(x3)
-        Me.Controls.Remove(x4)
-        Me.Controls.Remove(x5)
-        Me.Controls.Remove(x6)
-        x1?.Dispose()
-        x2?.Dispose()
-        x3?.Dispose()
-        x4?.Dispose()
-        x5?.Dispose()
-        x6?.Dispose()
+        Me.Controls.Remove(frmLunes)
+        Me.Controls.Remove(frmMartes)
+        Me.Controls.Remove(frmMiercoles)
+        Me.Controls.Remove(frmJueves)
+        Me.Controls.Remove(frmViernes)
+        Me.Controls.Remove(frmSabado)
+        frmLunes?.Dispose()
+        frmMartes?.Dispose()
+        frmMiercoles?.Dispose()
+        frmJueves?.Dispose()
+        frmViernes?.Dispose()
+        frmSabado?.Dispose()
         lblInfoMaterias1.Visible = False
         pnlDias.Visible = False
         pnlScrollDetallado.Controls.Clear()
         btnTest.Visible = True
 
-        x1 = New frmDia("Lunes")
-        x2 = New frmDia("Martes")
-        x3 = New frmDia("Miércoles")
-        x4 = New frmDia("Jueves")
-        x5 = New frmDia("Viernes")
-        x6 = New frmDia("Sábado")
+        frmLunes = New frmDia("Lunes")
+        frmMartes = New frmDia("Martes")
+        frmMiercoles = New frmDia("Miércoles")
+        frmJueves = New frmDia("Jueves")
+        frmViernes = New frmDia("Viernes")
+        frmSabado = New frmDia("Sábado")
 
 
         ' Two rows of three, 300 px apart, with rows at y 130 and y 400.
-        x1.Location = New Point(50, 130)
-        x2.Location = New Point(350, 130)
-        x3.Location = New Point(650, 130)
-        x4.Location = New Point(50, 400)
-        x5.Location = New Point(350, 400)
-        x6.Location = New Point(650, 400)
+        frmLunes.Location = New Point(50, 130)
+        frmMartes.Location = New Point(350, 130)
+        frmMiercoles.Location = New Point(650, 130)
+        frmJueves.Location = New Point(50, 400)
+        frmViernes.Location = New Point(350, 400)
+        frmSabado.Location = New Point(650, 400)
 
-        Me.Controls.Add(x1)
-        Me.Controls.Add(x2)
-        Me.Controls.Add(x3)
-        Me.Controls.Add(x4)
-        Me.Controls.Add(x5)
-        Me.Controls.Add(x6)
+        Me.Controls.Add(frmLunes)
+        Me.Controls.Add(frmMartes)
+        Me.Controls.Add(frmMiercoles)
+        Me.Controls.Add(frmJueves)
+        Me.Controls.Add(frmViernes)
+        Me.Controls.Add(frmSabado)
     End Sub
 
     ''' <summary>
@@ -98,14 +98,14 @@ Public Class pnlHorarioSemanal
 
     ''' <summary>
     ''' This is reachable only after crearHorariosDiarios has run, because that is the only place
-    ''' btnTest is made visible, so x1 to x4 are already set.
+    ''' btnTest is made visible, so frmLunes to frmJueves are already set.
     ''' </summary>
     Private Sub btnTest_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
         lblComoUsar.Visible = False
-        x1.agregarMateria("Materia", "13:00")
-        x2.agregarMateria("Materia", "13:00")
-        x3.agregarMateria("Materia", "13:00")
-        x4.agregarMateria("Materia", "13:00")
+        frmLunes.agregarMateria("Materia", "13:00")
+        frmMartes.agregarMateria("Materia", "13:00")
+        frmMiercoles.agregarMateria("Materia", "13:00")
+        frmJueves.agregarMateria("Materia", "13:00")
     End Sub
 
     Dim diaPrevio As String = ""
@@ -131,12 +131,12 @@ Public Class pnlHorarioSemanal
         comboGrupo.SelectedIndex = -1
         diaPrevio = ""
         turnoPrevio = ""
-        Me.Controls.Remove(x1)
-        Me.Controls.Remove(x2)
-        Me.Controls.Remove(x3)
-        Me.Controls.Remove(x4)
-        Me.Controls.Remove(x5)
-        Me.Controls.Remove(x6)
+        Me.Controls.Remove(frmLunes)
+        Me.Controls.Remove(frmMartes)
+        Me.Controls.Remove(frmMiercoles)
+        Me.Controls.Remove(frmJueves)
+        Me.Controls.Remove(frmViernes)
+        Me.Controls.Remove(frmSabado)
         For i = pnlScrollDetallado.Controls.Count - 1 To 0 Step -1
             pnlScrollDetallado.Controls(i).Dispose()
         Next
