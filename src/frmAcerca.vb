@@ -21,7 +21,7 @@ Public Class frmAcerca
     ''' <param name="sender">objeto donde ocurre el evento</param>
     ''' <param name="e">argumentos de evento del mouse</param>
     ''' <remarks>la funcion completa esta copiada de stackoverflow 29319884</remarks>
-    Private Sub pnlBorde_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, lblTitulo.MouseDown
+    Private Sub frmAcerca_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, lblTitulo.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' Capture is released first so Windows can take over the mouse for the drag.
             Me.Capture = False
